@@ -142,10 +142,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' SetDataObject without the copy flag leaves the data on the clipboard only while this
-        ' process runs. Passing txt1.Text copies plain text without any rich-text formatting. The
+        ' SetDataObject with the copy flag keeps the data on the clipboard after this process
+        ' exits. Passing txt1.Text copies plain text without any rich-text formatting. The
         ' call can throw an ExternalException if the clipboard is busy.
-        Clipboard.SetDataObject(txt1.Text)
+        Clipboard.SetDataObject(txt1.Text, True)
         Me.st1.Text = "Created & Coded By MIDEVIO© ¦ Text has been copied ... Thank you"
     End Sub
 
