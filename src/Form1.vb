@@ -122,8 +122,7 @@ Public Class Form1
     End Sub
 
     Private Sub lbl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl1.Click
-        ' Style 48 is MsgBoxStyle.Exclamation.
-        MsgBox("إدعوا لأخوكم", 48, "^__^")
+        MsgBox("إدعوا لأخوكم", MsgBoxStyle.Exclamation, "^__^")
     End Sub
 
     Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
@@ -150,8 +149,7 @@ Public Class Form1
     End Sub
 
     Private Sub lnk1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnk1.LinkClicked
-        ' Style 64 is MsgBoxStyle.Information.
-        MsgBox("Well my E-mail is : author@mail.example", 64, "E-MAIL")
+        MsgBox("Well my E-mail is : author@mail.example", MsgBoxStyle.Information, "E-MAIL")
     End Sub
 
 #End Region
